@@ -69,8 +69,6 @@ Public Class FormVacDistCalc
         Dec_Speed = 0
         Dec_DailyHours = 0
         Dec_TotalMiles = 0
-        ' Only this menu resets the running total. The button handler adds to it, so a second run
-        ' without Clear includes the previous trip.
         Dec_WorkingTotal = 0
         Str_InputDailyHours = ""
         TextBoxDays.Clear()
@@ -90,8 +88,8 @@ Public Class FormVacDistCalc
 
         ' Check is valid number.
         If Not (IsNumeric(TextBoxDays.Text)) Then
-            ' Int_Days is not set on this path, so the loop below runs with the count it last
-            ' held.
+            ' Ask no hours for days that are not a number.
+            Int_Days = 0
             TextBoxDays.Text = "ERROR"
 
         Else
@@ -110,21 +108,25 @@ Public Class FormVacDistCalc
 
         ' Check is valid number.
         If Not (IsNumeric(TextBoxSpeed.Text)) Then
-            ' Dec_Speed is not set on this path, so the daily miles below use the speed it last
-            ' held.
+            ' Ask no hours without a valid speed.
+            Int_Days = 0
             TextBoxSpeed.Text = "ERROR"
 
         Else
 
             ' Convert the value to a decimal.
-            Dec_Speed = Decimal.Parse(TextBoxSpeed.Text)
+            Dec_Speed = CDec(TextBoxSpeed.Text)
 
             ' Check that it is not negative or zero.
             If Dec_Speed <= 0 Then
                 TextBoxSpeed.Text = "Error"
+                Int_Days = 0
             End If
 
         End If
+
+        ' Start this trip's total from zero.
+        Dec_WorkingTotal = 0
 
         ' Ask the hours per day.
         For Counter As Integer = 1 To Int_Days
@@ -148,7 +150,7 @@ Public Class FormVacDistCalc
             End If
 
             ' Convert the value to a decimal.
-            Dec_DailyHours = Decimal.Parse(Str_InputDailyHours)
+            Dec_DailyHours = CDec(Str_InputDailyHours)
 
             ' Check that it is not negative or zero.
             If Dec_DailyHours <= 0 Then

@@ -89,22 +89,29 @@ Public Class FormVacDistCalcTests
         Job = Sub(form)
                   Enter(form, "60", "2")
                   Assert.Equal("810.0", form.TextBoxTotalMiles.Text)
+                  Enter(form, "10", "1")
+                  Assert.Equal("10.0", form.TextBoxTotalMiles.Text)
               End Sub
-        RunProgram("8", "5.5")
+        RunProgram("8", "5.5", "1")
         Assert.Empty(Messages)
     End Sub
 
     <Fact>
-    Public Sub SpeedAndDaysMarkNonNumericAsERRORAndNotPositiveAsError()
+    Public Sub SpeedAndDaysMarkNonNumericAsERRORAndNotPositiveAsErrorAndAskNoHours()
         Job = Sub(form)
+                  Enter(form, "60", "1")
+                  Enter(form, "60", "many")
                   Enter(form, "fast", "0")
                   Assert.Equal("ERROR", form.TextBoxSpeed.Text)
                   Assert.Equal("Error", form.TextBoxDays.Text)
                   Enter(form, "-5", "many")
                   Assert.Equal("Error", form.TextBoxSpeed.Text)
                   Assert.Equal("ERROR", form.TextBoxDays.Text)
+                  Enter(form, "fast", "1")
+                  Enter(form, "-5", "1")
+                  Assert.Equal("0.0", form.TextBoxTotalMiles.Text)
               End Sub
-        RunProgram()
+        RunProgram("8")
     End Sub
 
     <Fact>
