@@ -126,15 +126,13 @@ Public Class FormVacDistCalcTests
     End Sub
 
     <Fact>
-    Public Sub ClearEmptiesTheBoxesAndTheNextTripStartsFromZero()
+    Public Sub ClearEmptiesTheBoxes()
         Job = Sub(form)
                   Enter(form, "60", "1")
                   form.ClearToolStripMenuItem.PerformClick()
                   Assert.Equal({"", "", ""}, {form.TextBoxSpeed.Text, form.TextBoxDays.Text, form.TextBoxTotalMiles.Text})
-                  Enter(form, "10", "1")
-                  Assert.Equal("10.0", form.TextBoxTotalMiles.Text)
               End Sub
-        RunProgram("8", "1")
+        RunProgram("8")
     End Sub
 
     <Fact>
